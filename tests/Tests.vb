@@ -1,5 +1,3 @@
-Imports Xunit
-
 Public Class Tests
     <Fact> Public Sub CopiedRecordLeavesOriginal()
         Dim original As New CopyFileRecord With {.startbyte = 1, .lengthbyte = 2}
